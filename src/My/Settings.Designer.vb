@@ -53,6 +53,24 @@ Namespace My
                 Return CType(Me("zenmeVan_norvetraLizenz_norvetraLizenz"),String)
             End Get
         End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("localhost")>  _
+        Public ReadOnly Property DemoraumServer() As String
+            Get
+                Return CType(Me("DemoraumServer"),String)
+            End Get
+        End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("demo")>  _
+        Public ReadOnly Property DemoraumBenutzer() As String
+            Get
+                Return CType(Me("DemoraumBenutzer"),String)
+            End Get
+        End Property
     End Class
 End Namespace
 
