@@ -49,7 +49,7 @@ Public Class Dienst
                 Using client = listener.AcceptTcpClient()
                     Try
                         Bedienen(client.GetStream())
-                    Catch ex As IOException
+                    Catch ex As Exception
                         Protokoll("Fehler: " & ex.Message)
                     End Try
                 End Using
@@ -89,7 +89,9 @@ Public Class Dienst
             Dim body(CInt(headers("Content-Length")) - 1) As Byte
             Dim gelesen = 0
             While gelesen < body.Length
-                gelesen += stream.Read(body, gelesen, body.Length - gelesen)
+                Dim n = stream.Read(body, gelesen, body.Length - gelesen)
+                If n = 0 Then Throw New IOException("Anfrage unvollständig")
+                gelesen += n
             End While
             Soap(stream, Encoding.UTF8.GetString(body))
         Else
