@@ -1,6 +1,6 @@
 Public Class StartTests
 
-    Private Function Öffnen(adresse As String) As StartFRM
+    Private Function Öffnen(Optional adresse As String = "198.51.100.7") As StartFRM
         Vorbereiten(adresse)
         Dim f As New StartFRM
         f.Show()
@@ -10,7 +10,7 @@ Public Class StartTests
     <Fact>
     Public Sub Load_meldet_Start_mit_neuer_Session_Adresse_und_Geolocation()
         Dim alt = GV.SessionGUID
-        Using f = Öffnen("198.51.100.7")
+        Using f = Öffnen()
             Assert.NotEqual(alt, GV.SessionGUID)
             Assert.Equal({"DemoraumStatistik Zeitpunkt=""Start"" SessionGUID=""" & GV.SessionGUID.ToString() & """ Ip=""198.51.100.7"" GeoInfo=""Berlin,DE"""},
                          Zeilen("DemoraumStatistik"))
@@ -34,7 +34,7 @@ Public Class StartTests
 
     <Fact>
     Public Sub Start_meldet_Connect_zeigt_Sitzung_meldet_Close_dann_Feedback()
-        Dim f = Öffnen("198.51.100.7")
+        Dim f = Öffnen()
         Dim stand As New Dictionary(Of Type, String())
         Dim fenster = MitDialogen(Sub() f.ButtonStart.PerformClick(),
                                   Sub(d)
@@ -52,7 +52,7 @@ Public Class StartTests
 
     <Fact>
     Public Sub Link_öffnet_die_Website_im_Browser()
-        Using f = Öffnen("198.51.100.7")
+        Using f = Öffnen()
             Klicken(f.LabelURL)
             Warten(Function() Zeilen("xdg-open").Any())
             Assert.Equal({"xdg-open http://www.zentara.de"}, Zeilen("xdg-open"))
@@ -61,7 +61,7 @@ Public Class StartTests
 
     <Fact>
     Public Sub Exit_schließt_das_Startfenster()
-        Dim f = Öffnen("198.51.100.7")
+        Dim f = Öffnen()
         f.ButtonExit.PerformClick()
         Assert.True(f.IsDisposed)
     End Sub

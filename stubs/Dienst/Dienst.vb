@@ -39,24 +39,16 @@ Public Class Dienst
         t.Start()
     End Sub
 
-    Public Sub Beenden()
-        listener.Stop()
-    End Sub
-
     Private Sub Annehmen()
-        Try
-            Do
-                Using client = listener.AcceptTcpClient()
-                    Try
-                        Bedienen(client.GetStream())
-                    Catch ex As Exception
-                        Protokoll("Fehler: " & ex.Message)
-                    End Try
-                End Using
-            Loop
-        Catch ex As SocketException
-            ' Beenden stops the listener.
-        End Try
+        Do
+            Using client = listener.AcceptTcpClient()
+                Try
+                    Bedienen(client.GetStream())
+                Catch ex As Exception
+                    Protokoll("Fehler: " & ex.Message)
+                End Try
+            End Using
+        Loop
     End Sub
 
     Private Sub Bedienen(stream As NetworkStream)
