@@ -43,4 +43,13 @@ Public Class FeedbackTests
         Assert.Empty(MitDialogen(AddressOf f.Close, Sub(d) d.Close()))
         Assert.Empty(Zeilen("FeedBackMeldung"))
     End Sub
+
+    <Fact>
+    Public Sub Ohne_erreichbaren_Dienst_schließt_es_ohne_Dank()
+        Dim f = Öffnen()
+        GV.norvetraWebService.Url = "http://127.0.0.1:1/ewalizenz.asmx"
+        Klicken(f.CheckBoxLike)
+        Assert.Empty(MitDialogen(AddressOf f.Close, Sub(d) d.Close()))
+        Assert.True(f.IsDisposed)
+    End Sub
 End Class

@@ -51,6 +51,21 @@ Public Class StartTests
     End Sub
 
     <Fact>
+    Public Sub Ohne_erreichbaren_Dienst_läuft_die_Demo_trotzdem()
+        Dim adresse = My.Settings.zenmeVan_norvetraLizenz_norvetraLizenz
+        My.Settings("zenmeVan_norvetraLizenz_norvetraLizenz") = "http://127.0.0.1:1/ewalizenz.asmx"
+        Try
+            Dim f = Öffnen()
+            Assert.True(f.Visible)
+            Dim fenster = MitDialogen(Sub() f.ButtonStart.PerformClick(), Sub(d) d.Close())
+            Assert.Equal({GetType(RdpFRM), GetType(RückfrageFRM)}, fenster.Select(Function(d) d.GetType()))
+            Assert.True(f.IsDisposed)
+        Finally
+            My.Settings("zenmeVan_norvetraLizenz_norvetraLizenz") = adresse
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub Link_öffnet_die_Website_im_Browser()
         Using f = Öffnen()
             Klicken(f.LabelURL)

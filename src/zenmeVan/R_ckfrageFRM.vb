@@ -29,10 +29,14 @@ Public Class RückfrageFRM
 
     Private Sub RückfrageFRM_Closing(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
         ' Runs on every close, including the title bar button, and sends only if something was
-        ' given.
+        ' given. If the service can't be reached, the window just closes, without the thanks.
         If (CheckBoxDislike.Checked OrElse CheckBoxLike.Checked OrElse TextBoxKommentar.Text <> "" OrElse TextBoxEMail.Text <> "") Then
-            ' Senden des optionalen Feedbacks an WebService.
-            GV.norvetraWebService.FeedBackMeldung(FeedBackQuelle.Demoraum, CheckBoxLike.Checked, CheckBoxDislike.Checked, TextBoxKommentar.Text, TextBoxEMail.Text, GV.SessionGUID, Nothing, Nothing)
+            Try
+                ' Senden des optionalen Feedbacks an WebService.
+                GV.norvetraWebService.FeedBackMeldung(FeedBackQuelle.Demoraum, CheckBoxLike.Checked, CheckBoxDislike.Checked, TextBoxKommentar.Text, TextBoxEMail.Text, GV.SessionGUID, Nothing, Nothing)
+            Catch ex As Exception
+                Return
+            End Try
 
             MessageBox.Show("Vielen Dank für Ihr Feedback.", "Das hilft uns :)", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End If

@@ -98,7 +98,7 @@ Partial Class StartFRM
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.BackColor = System.Drawing.SystemColors.Window
-        Me.CancelButton = Me.ButtonStart
+        Me.CancelButton = Me.ButtonExit
         Me.ClientSize = New System.Drawing.Size(333, 243)
         Me.Controls.Add(Me.LabelURL)
         Me.Controls.Add(Me.LabelCopyright)

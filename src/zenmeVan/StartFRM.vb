@@ -14,13 +14,21 @@ Public Class StartFRM
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles ButtonStart.Click
         Dim RdpForm As New RdpFRM
         Me.Hide()
-        GV.norvetraWebService.DemoraumStatistik(norvetraLizenz.DemoraumZeitpunkt.Connect, GV.SessionGUID, IpAdress, GeoInfo)
+        Try
+            GV.norvetraWebService.DemoraumStatistik(norvetraLizenz.DemoraumZeitpunkt.Connect, GV.SessionGUID, IpAdress, GeoInfo)
+        Catch ex As Exception
+        End Try
         RdpForm.ShowDialog()
+        RdpForm.Dispose()
         ' ShowDialog blocks until the demo form closes, so Close is sent only after the session
         ' ends.
-        GV.norvetraWebService.DemoraumStatistik(norvetraLizenz.DemoraumZeitpunkt.Close, GV.SessionGUID, IpAdress, GeoInfo)
+        Try
+            GV.norvetraWebService.DemoraumStatistik(norvetraLizenz.DemoraumZeitpunkt.Close, GV.SessionGUID, IpAdress, GeoInfo)
+        Catch ex As Exception
+        End Try
         Dim NewFRM As New RückfrageFRM
         NewFRM.ShowDialog()
+        NewFRM.Dispose()
         Me.Close()
     End Sub
 
@@ -35,8 +43,12 @@ Public Class StartFRM
         'Start-Statistik
         GV.SessionGUID = Guid.NewGuid
         GV.norvetraWebService = New norvetraLizenz.norvetraLizenz
-        ' Load sets the GUID and client that the Start button's reports reuse.
-        GV.norvetraWebService.DemoraumStatistik(norvetraLizenz.DemoraumZeitpunkt.Start, GV.SessionGUID, IpAdress, GeoInfo)
+        ' Load sets the GUID and client that the Start button's reports reuse. A report that
+        ' can't be sent is left out, here and in Button1_Click, and the demo goes on.
+        Try
+            GV.norvetraWebService.DemoraumStatistik(norvetraLizenz.DemoraumZeitpunkt.Start, GV.SessionGUID, IpAdress, GeoInfo)
+        Catch ex As Exception
+        End Try
 
         ButtonExit.Focus()
         LabelCopyright.Text = Chr(169) & " BrariTix GmbH 1999 - " & Now.Year
@@ -78,7 +90,7 @@ Public Class StartFRM
 
         Try
             Using aWebClient As WebClient = New WebClient()
-                Dim aResult As String = System.Text.Encoding.ASCII.GetString(aWebClient.DownloadData(String.Format("http://www.geoplugin.net/xml.gp?ip={0}", IP)))
+                Dim aResult As String = System.Text.Encoding.UTF8.GetString(aWebClient.DownloadData(String.Format("http://www.geoplugin.net/xml.gp?ip={0}", IP)))
                 Dim aXMLDoc As New Xml.XmlDocument()
                 ' With no resolver, LoadXml fetches no external DTDs or entities.
                 aXMLDoc.XmlResolver = Nothing
