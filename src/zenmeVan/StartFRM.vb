@@ -11,7 +11,7 @@ Public Class StartFRM
     Dim IpAdress As String = GetExternalIP()
     Dim GeoInfo As String = getGeoLocation(IpAdress)
 
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles ButtonStart.Click
+    Private Sub ButtonStart_Click(sender As Object, e As EventArgs) Handles ButtonStart.Click
         Dim RdpForm As New RdpFRM
         Me.Hide()
         Try
@@ -39,12 +39,12 @@ Public Class StartFRM
     Private Sub ButtonExit_Click(sender As Object, e As EventArgs) Handles ButtonExit.Click
         Me.Close()
     End Sub
-    Private Sub Form1_Load(sender As Object, e As EventArgs) Handles Me.Load
+    Private Sub StartFRM_Load(sender As Object, e As EventArgs) Handles Me.Load
         'Start-Statistik
         GV.SessionGUID = Guid.NewGuid
         GV.norvetraWebService = New norvetraLizenz.norvetraLizenz
         ' Load sets the GUID and client that the Start button's reports reuse. A report that
-        ' can't be sent is left out, here and in Button1_Click, and the demo goes on.
+        ' can't be sent is left out, here and in ButtonStart_Click, and the demo goes on.
         Try
             GV.norvetraWebService.DemoraumStatistik(norvetraLizenz.DemoraumZeitpunkt.Start, GV.SessionGUID, IpAdress, GeoInfo)
         Catch ex As Exception
