@@ -27,7 +27,7 @@ End Enum
 <ComImport()>
 <ComVisible(True)>
 <Guid("E7E17DC4-3B71-4BA7-A8E6-281FFADCA28F")>
-<TypeLibType(4160S)>
+<TypeLibType(TypeLibTypeFlags.FDual Or TypeLibTypeFlags.FDispatchable)>
 Public Interface IMsRdpClient2
     Inherits IMsRdpClient
     <MethodImpl(MethodImplOptions.InternalCall)>
